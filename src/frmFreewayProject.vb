@@ -128,7 +128,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars4_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar4.Tick
+    Private Sub tmrCar4_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar4.Tick
         picCar4.Left += 5
         If picCar4.Location.X > 430 Then
             picCar4.Visible = False
@@ -147,7 +147,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars5_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar5.Tick
+    Private Sub tmrCar5_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar5.Tick
         picCar5.Left += 5
         If picCar5.Location.X > 430 Then
             picCar5.Visible = False
@@ -166,7 +166,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars6_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar6.Tick
+    Private Sub tmrCar6_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar6.Tick
         picCar6.Left -= 5
         ' Leftward cars mirror the rightward ones. They are parked at 430, just past the right
         ' edge, and leave once X drops below -40, at -45, fully off the left side.
@@ -187,7 +187,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars7_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar7.Tick
+    Private Sub tmrCar7_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar7.Tick
         picCar7.Left -= 5
         If picCar7.Location.X < -40 Then
             picCar7.Visible = False
@@ -206,7 +206,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars8_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar8.Tick
+    Private Sub tmrCar8_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar8.Tick
         picCar8.Left -= 5
         If picCar8.Location.X < -40 Then
             picCar8.Visible = False
@@ -225,7 +225,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars9_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar9.Tick
+    Private Sub tmrCar9_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar9.Tick
         picCar9.Left -= 5
         If picCar9.Location.X < -40 Then
             picCar9.Visible = False
@@ -244,7 +244,7 @@ Public Class frmFreewayProject
         End If
     End Sub
 
-    Private Sub tmrCars10_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar10.Tick
+    Private Sub tmrCar10_Tick(sender As System.Object, e As System.EventArgs) Handles tmrCar10.Tick
         picCar10.Left -= 5
         If picCar10.Location.X < -40 Then
             picCar10.Visible = False
